@@ -13,8 +13,8 @@ Public Class Form1
         Dim num2 As Integer
         num2 = Val(txtAdad2.Text)
 
-        Dim jam As Integer
-        jam = num1 + num2
+        Dim jam As Long
+        jam = CLng(num1) + num2
 
         MsgBox(jam)
     End Sub
@@ -26,8 +26,8 @@ Public Class Form1
         Dim num2 As Integer
         num2 = Val(txtAdad2.Text)
 
-        Dim tafreq As Integer
-        tafreq = num1 - num2
+        Dim tafreq As Long
+        tafreq = CLng(num1) - num2
 
         MsgBox(tafreq)
     End Sub
@@ -39,8 +39,8 @@ Public Class Form1
         Dim num2 As Integer
         num2 = Val(txtAdad2.Text)
 
-        Dim zarb As Integer
-        zarb = num1 * num2
+        Dim zarb As Long
+        zarb = CLng(num1) * num2
 
         MsgBox(zarb)
     End Sub
@@ -51,6 +51,10 @@ Public Class Form1
 
         Dim num2 As Integer
         num2 = Val(txtAdad2.Text)
+        If num2 = 0 Then
+            MsgBox("تقسیم بر صفر ممکن نیست")
+            Exit Sub
+        End If
 
         Dim taghsim As Integer
         ' / divides as Double, and storing in Integer rounds half to even, so 7/2 gives 4 and 5/2

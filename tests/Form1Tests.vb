@@ -44,6 +44,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ResultsOutsideIntegerRangeAndZeroDivisorDoNotCrash()
+        Assert.Equal("4000000000", Shown("2000000000", "2000000000", "btnJam"))
+        Assert.Equal("-4000000000", Shown("-2000000000", "2000000000", "btnMenha"))
+        Assert.Equal("10000000000", Shown("100000", "100000", "btnZarb"))
+        Assert.Equal("تقسیم بر صفر ممکن نیست", Shown("7", "", "btnTaghsim"))
+    End Sub
+
+    <Fact>
     Public Sub ProgramStartsAndKeepsRunning()
         Using program As Diagnostics.Process = Diagnostics.Process.Start("mono", """" & GetType(MashinHesab_easy_.Form1).Assembly.Location & """")
             Try
