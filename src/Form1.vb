@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.ApplicationServices
 Public Class Form1
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
 
